@@ -1,0 +1,12 @@
+Module modFunctions
+
+    Public strProgramDataFolder As String
+
+    ''' <summary>
+    ''' Ends the program at once.
+    ''' </summary>
+    Public Sub KillApp()
+        End
+    End Sub
+
+End Module
