@@ -149,9 +149,25 @@ Public Class Form1
 
     Private Sub SaveSettings()
 
+        ' The five answers are kept beside Example.txt, each under the name of its box.
+        Using writer As New System.Resources.ResXResourceWriter(strProgramDataFolder & "\Settings.resx")
+            For Each txtAnswer As TextBox In {txtWhatProblems, txtSellingProposition, txtWhatFeatures, txtWhatBenefits, txtIrresistibleOffer}
+                writer.AddResource(txtAnswer.Name, txtAnswer.Text)
+            Next
+        End Using
+
     End Sub
 
     Private Sub RestoreSettings()
+
+        ' On the first start there is no settings file yet and the boxes stay empty.
+        If File.Exists(strProgramDataFolder & "\Settings.resx") Then
+            Using settings As New System.Resources.ResXResourceSet(strProgramDataFolder & "\Settings.resx")
+                For Each txtAnswer As TextBox In {txtWhatProblems, txtSellingProposition, txtWhatFeatures, txtWhatBenefits, txtIrresistibleOffer}
+                    txtAnswer.Text = settings.GetString(txtAnswer.Name)
+                Next
+            End Using
+        End If
 
     End Sub
 
